@@ -289,8 +289,8 @@ Partial Class Form1
         '
         'ButtonsBindingSource
         '
-        Me.ButtonsBindingSource.DataMember = "Buttons"
         Me.ButtonsBindingSource.DataSource = Me.MRCFGBindingSource
+        Me.ButtonsBindingSource.DataMember = "Buttons"
         '
         'MRCFGBindingSource
         '
@@ -376,8 +376,8 @@ Partial Class Form1
         '
         'FKButtonsTASKSBindingSource
         '
-        Me.FKButtonsTASKSBindingSource.DataMember = "FK_Buttons_TASKS"
         Me.FKButtonsTASKSBindingSource.DataSource = Me.ButtonsBindingSource
+        Me.FKButtonsTASKSBindingSource.DataMember = "FK_Buttons_TASKS"
         '
         'GroupPanel2
         '

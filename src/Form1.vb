@@ -18,6 +18,8 @@ Public Class Form1
             NRow.BINDEX = (i - 1)
             MRCFG.Buttons.Rows.Add(NRow)
         Next
+        ' Makes the tasks list follow the first button now that the rows are there.
+        ButtonsBindingSource.ResetBindings(True)
         If Loader.DLT = -1 Then 'No Device selected show message and exit
             MsgBox("Please Select the drive that to be used in MR1301", MsgBoxStyle.Exclamation)
             Exit Sub

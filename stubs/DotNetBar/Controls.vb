@@ -1,5 +1,6 @@
 ' Stand-in for DevComponents.DotNetBar.Controls (not served by any registry): each control is a
 ' plain Windows Forms control with the members that this program's forms use.
+Imports System.ComponentModel
 Imports System.Text.RegularExpressions
 Imports DevComponents.DotNetBar
 
@@ -50,8 +51,26 @@ Namespace DevComponents.DotNetBar.Controls
         Public ReadOnly Property StyleMouseOver As New ElementStyle
     End Class
 
+    ' Binds itself again each time its BindingSource swaps in a new list, so that the columns are
+    ' matched to the new list's properties.
     Public Class DataGridViewX
         Inherits DataGridView
+
+        Protected Overrides Sub OnDataSourceChanged(e As EventArgs)
+            MyBase.OnDataSourceChanged(e)
+            Dim source = TryCast(DataSource, BindingSource)
+            If source IsNot Nothing Then
+                RemoveHandler source.ListChanged, AddressOf SourceListChanged
+                AddHandler source.ListChanged, AddressOf SourceListChanged
+            End If
+        End Sub
+
+        Private Sub SourceListChanged(sender As Object, e As ListChangedEventArgs)
+            If e.ListChangedType = ListChangedType.PropertyDescriptorChanged Then
+                DataSource = Nothing
+                DataSource = sender
+            End If
+        End Sub
     End Class
 
     ' Shows its markup text as plain text: tags left out, &nbsp; as a space.
