@@ -63,8 +63,8 @@ Public Class Form1
     End Sub
 
     Sub LoadConfigFromSD()
-        ' Drive names end in a backslash, e.g. "E:\" gives "E:\MRCFG".
-        Dim PathToFile As String = My.Computer.FileSystem.Drives(WorkDrive).Name & "MRCFG"
+        ' MRCFG sits at the drive's root, whether or not the drive's name ends in a separator: "E:\" gives "E:\MRCFG".
+        Dim PathToFile As String = Path.Combine(My.Computer.FileSystem.Drives(WorkDrive).Name, "MRCFG")
         If Not My.Computer.FileSystem.FileExists(PathToFile) Then
             MsgBox("Configuration File Not Found !,New File will be created upon saving settings")
             Exit Sub
@@ -141,7 +141,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
-        Dim PathToFile As String = My.Computer.FileSystem.Drives(WorkDrive).Name & "MRCFG"
+        Dim PathToFile As String = Path.Combine(My.Computer.FileSystem.Drives(WorkDrive).Name, "MRCFG")
         If Not My.Computer.FileSystem.FileExists(PathToFile) Then
             MsgBox("Configuration File Not Found !,New File will be created")
         End If
