@@ -1,4 +1,5 @@
 Imports System.Collections.Generic
+Imports System.Linq
 Imports System.Reflection
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
@@ -9,6 +10,19 @@ Public Module Card
 
     ' The texts of the message boxes shown by the last Load.
     Public Shown As List(Of String)
+
+    ' An MRCFG as SAVE writes it, with tasks for MSG 01 ("@B-00") and MSG 03 ("@B-02").
+    Public Function Sample() As String()
+        Dim lines As New List(Of String) From {"$MRSETTINGS$"}
+        For i = 0 To 15
+            lines.Add("@B-" & i.ToString("D2"))
+            If i = 0 Then lines.AddRange({"#M=ONE.MP3>002<", "#D=010<"})
+            If i = 2 Then lines.AddRange({"#D=005<", "#M=two.wav>001<"})
+            lines.Add("#ENDTASK")
+        Next
+        lines.Add("$MRSETTINGS$")
+        Return lines.ToArray()
+    End Function
 
     ' Empties the card, then writes the media files and, unless it is Nothing, MRCFG.
     Public Sub Prepare(config As String, ParamArray media As String())
@@ -60,6 +74,16 @@ Public Module Card
             action()
         End Using
         Return texts
+    End Function
+
+    Public Function Find(Of T As Control)(form As Form, name As String) As T
+        Return form.Controls.Find(name, True).Single()
+    End Function
+
+    ' The rows that a grid shows, each as its cells' text joined by spaces.
+    Public Function Cells(grid As DataGridView) As String()
+        Return grid.Rows.Cast(Of DataGridViewRow).Select(
+            Function(r) String.Join(" ", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.FormattedValue))).ToArray()
     End Function
 
     Public Sub CloseForms()
