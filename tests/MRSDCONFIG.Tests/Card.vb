@@ -4,7 +4,7 @@ Imports System.Reflection
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-' Opens the program's forms as a user does, on the SD card stand-in that stubs/card mounts.
+' Opens the program's forms as a user does, on the SD card stand-in that stubs/card.sh mounts.
 Public Module Card
     Public Const Root As String = "/mnt/mrcard"
 
@@ -24,15 +24,15 @@ Public Module Card
         Return lines.ToArray()
     End Function
 
-    ' Empties the card, then writes the media files and, unless it is Nothing, MRCFG.
-    Public Sub Prepare(config As String, ParamArray media As String())
+    ' Empties the card, then writes the media files and, unless config is Nothing, MRCFG with its lines.
+    Public Sub Prepare(config As String(), ParamArray media As String())
         For Each f In Directory.GetFiles(Root)
             File.Delete(f)
         Next
         For Each m In media
             File.WriteAllText(Path.Combine(Root, m), "media")
         Next
-        If config IsNot Nothing Then File.WriteAllText(Path.Combine(Root, "MRCFG"), config)
+        If config IsNot Nothing Then File.WriteAllLines(Path.Combine(Root, "MRCFG"), config)
     End Sub
 
     Public Function OpenLoader() As Global.MRSDCONFIG.Loader

@@ -13,7 +13,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub GridsShowTheButtonsAndTheSelectedButtonsTasks()
-        Prepare(String.Join(vbLf, Sample()))
+        Prepare(Sample())
         Dim form = Load()
         Assert.Equal(Enumerable.Range(1, 16).Select(Function(i) "MSG " & i.ToString("D2")), Cells(form.DataGridViewX1))
         Assert.Equal({"0 MEDIA ONE.MP3 2", "1 DELAY 10 N/A"}, Cells(form.DataGridViewX2))
@@ -23,7 +23,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub LoadReadsMrcfgOntoTheButtons()
-        Prepare(String.Join(vbLf, Sample()))
+        Prepare(Sample())
         Dim form = Load()
         Assert.Empty(Shown)
         Assert.Equal({"MSG 01 0 MEDIA ONE.MP3 2", "MSG 01 1 DELAY 10 N/A", "MSG 03 0 DELAY 5 N/A", "MSG 03 1 MEDIA two.wav 1"},
@@ -36,14 +36,14 @@ Public Class Form1Tests
         Load()
         Assert.Equal({"Configuration File Not Found !,New File will be created upon saving settings"}, Shown)
         CloseForms()
-        Prepare("@B-00" & vbLf & "#ENDTASK")
+        Prepare({"@B-00", "#ENDTASK"})
         Assert.Empty(Load().MRCFG.TASKS)
         Assert.Equal({"Invalid File"}, Shown)
     End Sub
 
     <Fact>
     Public Sub AddDelayPutsTheTypedValueLastOnTheSelectedButton()
-        Prepare(String.Join(vbLf, Sample()))
+        Prepare(Sample())
         Dim form = Load()
         SelectButton(form, 2)
         Find(Of NumericUpDown)(form, "IntegerInput1").Text = "7"
@@ -53,7 +53,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub AddMediaPutsTheFileWithItsRepeatOnTheSelectedButton()
-        Prepare(String.Join(vbLf, Sample()), "ONE.MP3", "two.wav", "three.WMA")
+        Prepare(Sample(), "ONE.MP3", "two.wav", "three.WMA")
         Dim form = Load()
         Dim tree = Find(Of TreeView)(form, "INDMSG")
         tree.SelectedNode = tree.Nodes.Cast(Of TreeNode).Single(Function(n) n.Text = "three.WMA")
@@ -66,7 +66,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub DeleteRemovesTheSelectedTaskAndClearAllTheButtonsTasks()
-        Prepare(String.Join(vbLf, Sample()))
+        Prepare(Sample())
         Dim form = Load()
         form.DataGridViewX2.CurrentCell = form.DataGridViewX2.Rows(1).Cells(0)
         form.Button1.PerformClick()
@@ -80,7 +80,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub SaveWritesMrcfgAtTheRootAndLoadReadsItBack()
-        Prepare(String.Join(vbLf, Sample()))
+        Prepare(Sample())
         Dim form = Load()
         File.Delete(Path.Combine(Root, "MRCFG"))
         Assert.Equal({"Configuration File Not Found !,New File will be created"}, Answering(AddressOf form.Button3.PerformClick))
