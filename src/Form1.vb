@@ -141,6 +141,10 @@ Public Class Form1
     End Sub
 
     Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
+        If Not My.Computer.FileSystem.Drives(WorkDrive).IsReady Then
+            MsgBox("Device Is Not Ready !", MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
         Dim PathToFile As String = Path.Combine(My.Computer.FileSystem.Drives(WorkDrive).Name, "MRCFG")
         If Not My.Computer.FileSystem.FileExists(PathToFile) Then
             MsgBox("Configuration File Not Found !,New File will be created")

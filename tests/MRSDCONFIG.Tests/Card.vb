@@ -7,6 +7,8 @@ Imports System.Reflection
 ' Opens the program's forms as a user does, on the SD card stand-in that stubs/card.sh mounts.
 Public Module Card
     Public Const Root As String = "/mnt/mrcard"
+    ' The card reader with no card in it, which stubs/card.sh also mounts: listed, but not ready.
+    Public Const Reader As String = "/mnt/reader/slot"
 
     ' The texts of the message boxes shown by the last Load.
     Public Shown As List(Of String)
@@ -41,11 +43,11 @@ Public Module Card
         Return form
     End Function
 
-    Public Function CardIndex(form As Global.MRSDCONFIG.Loader) As Integer
+    Public Function CardIndex(form As Global.MRSDCONFIG.Loader, Optional drive As String = Root) As Integer
         For i = 0 To form.Drives.Items.Count - 1
-            If form.Drives.Items(i).ToString() = Root Then Return i
+            If form.Drives.Items(i).ToString() = drive Then Return i
         Next
-        Throw New InvalidOperationException("The card stand-in is not mounted at " & Root)
+        Throw New InvalidOperationException("The card stand-in is not mounted at " & drive)
     End Function
 
     ' Chooses the drive at index in the Loader and clicks LOAD; returns the Form1 that it opens.

@@ -25,6 +25,17 @@ Public Class LoaderTests
     End Sub
 
     <Fact>
+    Public Sub ADriveThatIsNotReadyIsToldOfAndNotWrittenTo()
+        Dim form = OpenLoader()
+        form.Drives.SelectedIndex = CardIndex(form)
+        Assert.Equal({"Device Is Not Ready !"}, Answering(Sub() form.Drives.SelectedIndex = CardIndex(form, Reader)))
+        Assert.Equal("Volume Name  : ", form.Label2.Text)
+        Assert.Equal(0, form.ProgressBarX1.Value)
+        Dim configurator = Load(CardIndex(form, Reader))
+        Assert.Equal({"Device Is Not Ready !"}, Answering(AddressOf configurator.Button3.PerformClick))
+    End Sub
+
+    <Fact>
     Public Sub LoadOnTheCardOpensForm1WithButtonsAndMedia()
         Prepare(Nothing, "ONE.MP3", "two.wav", "three.WMA", "notes.txt", "song.mp4")
         Dim form = Load()
