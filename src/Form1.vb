@@ -125,6 +125,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button5_Click(sender As System.Object, e As System.EventArgs) Handles Button5.Click
+        If INDMSG.SelectedNode Is Nothing Then Exit Sub
         Dim RootPathToMedia As String = My.Computer.FileSystem.Drives(WorkDrive).Name
 
         Dim tmprw As MRCFG.ButtonsRow = CType(ButtonsBindingSource.Current, DataRowView).Row

@@ -52,9 +52,11 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub AddMediaPutsTheFileWithItsRepeatOnTheSelectedButton()
+    Public Sub AddMediaPutsTheChosenFileWithItsRepeatOnTheSelectedButton()
         Prepare(Sample(), "ONE.MP3", "two.wav", "three.WMA")
         Dim form = Load()
+        form.Button5.PerformClick()
+        Assert.Equal({"0 MEDIA ONE.MP3 2", "1 DELAY 10 N/A"}, Cells(form.DataGridViewX2))
         Dim tree = Find(Of TreeView)(form, "INDMSG")
         tree.SelectedNode = tree.Nodes.Cast(Of TreeNode).Single(Function(n) n.Text = "three.WMA")
         Dim repeat = Find(Of NumericUpDown)(form, "IntegerInput3")
