@@ -69,59 +69,59 @@ Public Class Form1
             MsgBox("Configuration File Not Found !,New File will be created upon saving settings")
             Exit Sub
         End If
-        Dim rd As New StreamReader(PathToFile)
-        If rd.ReadLine() = "$MRSETTINGS$" Then
-            While Not rd.EndOfStream
-                Dim curl As String = rd.ReadLine
-                ' Only button headers are handled here, so the closing "$MRSETTINGS$" line is
-                ' passed over.
-                If curl.Chars(0) = "@" And curl.Chars(1) = "B" And curl.Chars(2) = "-" Then
-                    Dim index As Integer = 0
-                    ' Two digits after "@B-" form the zero-based index, e.g. "@B-05" gives 5, then
-                    ' 6 below, so it maps to "MSG 06".
-                    Dim bid As Integer = (curl.Chars(3) + curl.Chars(4))
-                    bid += 1
-                    curl = rd.ReadLine
-                    While curl <> "#ENDTASK"
-                        ' Every task line starts with "#", so the second character tells media
-                        ' from delay.
-                        Select Case curl(1)
-                            Case "M"
-                                ' A media line looks like "#M=NAME>003<": the text before ">" is
-                                ' the file name and the digits between ">" and "<" are the repeat
-                                ' count.
-                                Dim tmpeh As String = curl.Replace("#M=", "")
-                                tmpeh = tmpeh.Remove(tmpeh.IndexOf(">"))
-                                Dim rpadp As Integer = curl.Substring(curl.IndexOf(">") + 1).Replace("<", "")
-                                Dim NRow As MRCFG.TASKSRow = MRCFG.TASKS.NewRow
-                                NRow.TASKTYPE = "MEDIA"
-                                NRow.TASKDETAIL = tmpeh
-                                NRow.TASKMISC = rpadp  'REPEAT
-                                NRow.BID = "MSG " + bid.ToString("D2")
-                                NRow.TORDER = index
-                                index += 1
-                                MRCFG.TASKS.Rows.Add(NRow)
-                            Case "D"
-                                ' Only the three characters after "#D=" are read, e.g. "#D=010<"
-                                ' gives 10, so a saved delay must stay within 0 to 999.
-                                Dim dly As Integer = (curl.Chars(3) + curl.Chars(4) + curl.Chars(5))
-                                Dim NRow As MRCFG.TASKSRow = MRCFG.TASKS.NewRow
-                                NRow.TASKTYPE = "DELAY"
-                                NRow.TASKDETAIL = dly
-                                NRow.TASKMISC = "N/A"
-                                NRow.BID = "MSG " + bid.ToString("D2")
-                                NRow.TORDER = index
-                                index += 1
-                                MRCFG.TASKS.Rows.Add(NRow)
-                        End Select
+        Using rd As New StreamReader(PathToFile)
+            If rd.ReadLine() = "$MRSETTINGS$" Then
+                While Not rd.EndOfStream
+                    Dim curl As String = rd.ReadLine
+                    ' Only button headers are handled here, so the closing "$MRSETTINGS$" line is
+                    ' passed over.
+                    If curl.Chars(0) = "@" And curl.Chars(1) = "B" And curl.Chars(2) = "-" Then
+                        Dim index As Integer = 0
+                        ' Two digits after "@B-" form the zero-based index, e.g. "@B-05" gives 5, then
+                        ' 6 below, so it maps to "MSG 06".
+                        Dim bid As Integer = (curl.Chars(3) + curl.Chars(4))
+                        bid += 1
                         curl = rd.ReadLine
-                    End While
-                End If
-            End While
-        Else
-            MsgBox("Invalid File")
-        End If
-        rd.Close()
+                        While curl <> "#ENDTASK"
+                            ' Every task line starts with "#", so the second character tells media
+                            ' from delay.
+                            Select Case curl(1)
+                                Case "M"
+                                    ' A media line looks like "#M=NAME>003<": the text before ">" is
+                                    ' the file name and the digits between ">" and "<" are the repeat
+                                    ' count.
+                                    Dim tmpeh As String = curl.Replace("#M=", "")
+                                    tmpeh = tmpeh.Remove(tmpeh.IndexOf(">"))
+                                    Dim rpadp As Integer = curl.Substring(curl.IndexOf(">") + 1).Replace("<", "")
+                                    Dim NRow As MRCFG.TASKSRow = MRCFG.TASKS.NewRow
+                                    NRow.TASKTYPE = "MEDIA"
+                                    NRow.TASKDETAIL = tmpeh
+                                    NRow.TASKMISC = rpadp  'REPEAT
+                                    NRow.BID = "MSG " + bid.ToString("D2")
+                                    NRow.TORDER = index
+                                    index += 1
+                                    MRCFG.TASKS.Rows.Add(NRow)
+                                Case "D"
+                                    ' Only the three characters after "#D=" are read, e.g. "#D=010<"
+                                    ' gives 10, so a saved delay must stay within 0 to 999.
+                                    Dim dly As Integer = (curl.Chars(3) + curl.Chars(4) + curl.Chars(5))
+                                    Dim NRow As MRCFG.TASKSRow = MRCFG.TASKS.NewRow
+                                    NRow.TASKTYPE = "DELAY"
+                                    NRow.TASKDETAIL = dly
+                                    NRow.TASKMISC = "N/A"
+                                    NRow.BID = "MSG " + bid.ToString("D2")
+                                    NRow.TORDER = index
+                                    index += 1
+                                    MRCFG.TASKS.Rows.Add(NRow)
+                            End Select
+                            curl = rd.ReadLine
+                        End While
+                    End If
+                End While
+            Else
+                MsgBox("Invalid File")
+            End If
+        End Using
     End Sub
 
     Private Sub Button5_Click(sender As System.Object, e As System.EventArgs) Handles Button5.Click
