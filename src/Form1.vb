@@ -22,6 +22,7 @@ Public Class Form1
         ButtonsBindingSource.ResetBindings(True)
         If Loader.DLT = -1 Then 'No Device selected show message and exit
             MsgBox("Please Select the drive that to be used in MR1301", MsgBoxStyle.Exclamation)
+            Me.Close()
             Exit Sub
         End If
         WorkDrive = Loader.DLT
