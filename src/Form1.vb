@@ -91,13 +91,13 @@ Public Class Form1
                                     ' A media line looks like "#M=NAME>003<": the text before ">" is
                                     ' the file name and the digits between ">" and "<" are the repeat
                                     ' count.
-                                    Dim tmpeh As String = curl.Replace("#M=", "")
-                                    tmpeh = tmpeh.Remove(tmpeh.IndexOf(">"))
-                                    Dim rpadp As Integer = curl.Substring(curl.IndexOf(">") + 1).Replace("<", "")
+                                    Dim media As String = curl.Replace("#M=", "")
+                                    media = media.Remove(media.IndexOf(">"))
+                                    Dim repeat As Integer = curl.Substring(curl.IndexOf(">") + 1).Replace("<", "")
                                     Dim NRow As MRCFG.TASKSRow = MRCFG.TASKS.NewRow
                                     NRow.TASKTYPE = "MEDIA"
-                                    NRow.TASKDETAIL = tmpeh
-                                    NRow.TASKMISC = rpadp  'REPEAT
+                                    NRow.TASKDETAIL = media
+                                    NRow.TASKMISC = repeat
                                     NRow.BID = "MSG " + bid.ToString("D2")
                                     NRow.TORDER = index
                                     index += 1
