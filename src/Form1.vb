@@ -155,16 +155,16 @@ Public Class Form1
         Dim wr As New StreamWriter(PathToFile, False)
         wr.WriteLine("$MRSETTINGS$")
         For Each b As MRCFG.ButtonsRow In MRCFG.Buttons
-            wr.WriteLine("@B-{0:D2}", CInt(b.BINDEX))
+            wr.WriteLine("@B-{0:D2}", b.BINDEX)
             ' Sorting by TORDER writes tasks in playback order, which the loader numbers from 0
             ' again.
-            Dim qt As MRCFG.TASKSRow() = MRCFG.TASKS.Select("BID = '" + b.ButtonID + "'", "TORDER ASC")
-            For Each Qq As MRCFG.TASKSRow In qt
-                Select Case Qq.TASKTYPE
+            Dim tasks As MRCFG.TASKSRow() = MRCFG.TASKS.Select("BID = '" + b.ButtonID + "'", "TORDER ASC")
+            For Each task As MRCFG.TASKSRow In tasks
+                Select Case task.TASKTYPE
                     Case "MEDIA"
-                        wr.WriteLine("#M={0:S}>{1:D3}<", Qq.TASKDETAIL, CInt(Qq.TASKMISC))
+                        wr.WriteLine("#M={0:S}>{1:D3}<", task.TASKDETAIL, CInt(task.TASKMISC))
                     Case "DELAY"
-                        wr.WriteLine("#D={0:D3}<", CInt(Qq.TASKDETAIL))
+                        wr.WriteLine("#D={0:D3}<", CInt(task.TASKDETAIL))
                 End Select
             Next
             wr.WriteLine("#ENDTASK")
