@@ -48,15 +48,15 @@ Public Class Form1
 
     Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
         Dim tmprw As MRCFG.ButtonsRow = CType(ButtonsBindingSource.Current, DataRowView).Row
-        Dim mnr As MRCFG.TASKSRow = MRCFG.TASKS.NewRow
-        mnr.TASKTYPE = "DELAY"
-        mnr.TASKDETAIL = IntegerInput1.Value
-        mnr.TASKMISC = "N/A"
-        mnr.BID = tmprw.ButtonID
+        Dim NRow As MRCFG.TASKSRow = MRCFG.TASKS.NewRow
+        NRow.TASKTYPE = "DELAY"
+        NRow.TASKDETAIL = IntegerInput1.Value
+        NRow.TASKMISC = "N/A"
+        NRow.BID = tmprw.ButtonID
         ' The count of tasks shown for the selected button puts the new task last, matching the
         ' zero-based order the loader assigns.
-        mnr.TORDER = FKButtonsTASKSBindingSource.Count
-        MRCFG.TASKS.Rows.Add(mnr)
+        NRow.TORDER = FKButtonsTASKSBindingSource.Count
+        MRCFG.TASKS.Rows.Add(NRow)
     End Sub
 
     Private Sub GroupPanel1_Click(sender As System.Object, e As System.EventArgs) Handles GroupPanel1.Click
@@ -130,15 +130,15 @@ Public Class Form1
         Dim RootPathToMedia As String = My.Computer.FileSystem.Drives(WorkDrive).Name
 
         Dim tmprw As MRCFG.ButtonsRow = CType(ButtonsBindingSource.Current, DataRowView).Row
-        Dim mnr As MRCFG.TASKSRow = MRCFG.TASKS.NewRow
-        mnr.TASKTYPE = "MEDIA"
+        Dim NRow As MRCFG.TASKSRow = MRCFG.TASKS.NewRow
+        NRow.TASKTYPE = "MEDIA"
         ' Stores the path from GetShortPath with the drive root removed, so the file holds
         ' root-relative names.
-        mnr.TASKDETAIL = GetShortPath((RootPathToMedia & INDMSG.SelectedNode.Text)).Replace(RootPathToMedia, "")
-        mnr.TASKMISC = IntegerInput3.Value
-        mnr.BID = tmprw.ButtonID
-        mnr.TORDER = FKButtonsTASKSBindingSource.Count
-        MRCFG.TASKS.Rows.Add(mnr)
+        NRow.TASKDETAIL = GetShortPath(RootPathToMedia & INDMSG.SelectedNode.Text).Replace(RootPathToMedia, "")
+        NRow.TASKMISC = IntegerInput3.Value
+        NRow.BID = tmprw.ButtonID
+        NRow.TORDER = FKButtonsTASKSBindingSource.Count
+        MRCFG.TASKS.Rows.Add(NRow)
         IntegerInput3.Value = 0
     End Sub
 
