@@ -42,7 +42,7 @@ Public Class LoaderTests
         Assert.True(form.Visible)
         Assert.Equal(Enumerable.Range(1, 16).Select(Function(i) "MSG " & i.ToString("D2")),
                      form.MRCFG.Buttons.Select(Function(b) b.ButtonID))
-        Dim tree As TreeView = form.Controls.Find("INDMSG", True).Single()
+        Dim tree = Find(Of TreeView)(form, "INDMSG")
         Assert.Equal({"ONE.MP3", "three.WMA", "two.wav"},
                      tree.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text).OrderBy(Function(t) t))
     End Sub
